@@ -1,6 +1,4 @@
 Public Class Form2
-    Dim ten1 As Double
-    Dim ten As Integer
     Dim oy As Integer
     Dim hu As Integer = 0
     Dim han As Integer = 0
@@ -104,68 +102,75 @@ Public Class Form2
         ' A han or hu of 0 means nothing has been chosen yet, and TextBox1 keeps its text.
         If han <> 0 Then
             If hu <> 0 Then
-                ' Going by the multipliers and caps, oy 1 is non-dealer and 2 is dealer. Any other
-                ' value leaves ten unchanged.
-                If oy = 1 Then
-                    If han <= 5 Then
-                        ' Non-dealer win: fu × 4 × 2^(2+han). Example: 30 fu 3 han gives 30 × 4 ×
-                        ' 32 = 3840, which rounds up below to 3900.
-                        ten = hu * 4 * (2 ^ (2 + han))
-                        ' 50, 100 and 25 fu always give a whole hundred here, and the round-up
-                        ' below adds 100 even to a whole hundred, so these are skipped. Example:
-                        ' 50 fu 1 han is 1600 and stays 1600.
-                        If hu <> 50 Then
-                            If hu <> 100 Then
-                                If hu <> 25 Then
-                                    ten1 = ten * 0.01
-                                    ten1 = Int(ten1) + 1
-                                    ten = ten1 * 100
-                                End If
-                            End If
-                        End If
-                        ' The cap is 8000. From 5 han every fu reaches it; 25 fu gives 25 × 4 ×
-                        ' 128 = 12800.
-                        If ten >= 8000 Then
-                            ten = 8000
-                        End If
-                    End If
-                    If han >= 6 Then
-                        ' hantei only sets han to 6, 8, 12 or 16 here, giving 12000, 16000, 24000
-                        ' or 32000.
-                        ten = han * 2000
-                    End If
-                End If
-                If oy = 2 Then
-                    If han <= 5 Then
-                        ' The dealer gets fu × 6. The same three fu values already give whole
-                        ' hundreds, and the cap is 12000.
-                        ten = hu * 6 * (2 ^ (2 + han))
-                        If hu <> 50 Then
-                            If hu <> 100 Then
-                                If hu <> 25 Then
-                                    ten1 = ten * 0.01
-                                    ten1 = Int(ten1) + 1
-                                    ten = ten1 * 100
-                                End If
-                            End If
-                        End If
-                        If ten >= 12000 Then
-                            ten = 12000
-                        End If
-                    End If
-                    If han >= 6 Then
-                        ' This gives 18000, 24000, 36000 or 48000.
-                        ten = han * 3000
-                    End If
-                End If
-
-
-                TextBox1.Text = ten
+                TextBox1.Text = keisan(oy, hu, han)
             End If
 
 
         End If
     End Sub
+
+    ''' <summary>
+    ''' The points of a hand for oy, hu and han. The tsumo dialog (Form5) uses the same rules.
+    ''' </summary>
+    Friend Shared Function keisan(ByVal oy As Integer, ByVal hu As Integer, ByVal han As Integer) As Integer
+        Dim ten1 As Double
+        Dim ten As Integer
+        ' Going by the multipliers and caps, oy 1 is non-dealer and 2 is dealer. Any other
+        ' value gives 0.
+        If oy = 1 Then
+            If han <= 5 Then
+                ' Non-dealer win: fu × 4 × 2^(2+han). Example: 30 fu 3 han gives 30 × 4 ×
+                ' 32 = 3840, which rounds up below to 3900.
+                ten = hu * 4 * (2 ^ (2 + han))
+                ' 50, 100 and 25 fu always give a whole hundred here, and the round-up
+                ' below adds 100 even to a whole hundred, so these are skipped. Example:
+                ' 50 fu 1 han is 1600 and stays 1600.
+                If hu <> 50 Then
+                    If hu <> 100 Then
+                        If hu <> 25 Then
+                            ten1 = ten * 0.01
+                            ten1 = Int(ten1) + 1
+                            ten = ten1 * 100
+                        End If
+                    End If
+                End If
+                ' The cap is 8000. From 5 han every fu reaches it; 25 fu gives 25 × 4 ×
+                ' 128 = 12800.
+                If ten >= 8000 Then
+                    ten = 8000
+                End If
+            End If
+            If han >= 6 Then
+                ' hantei only sets han to 6, 8, 12 or 16 here, giving 12000, 16000, 24000
+                ' or 32000.
+                ten = han * 2000
+            End If
+        End If
+        If oy = 2 Then
+            If han <= 5 Then
+                ' The dealer gets fu × 6. The same three fu values already give whole
+                ' hundreds, and the cap is 12000.
+                ten = hu * 6 * (2 ^ (2 + han))
+                If hu <> 50 Then
+                    If hu <> 100 Then
+                        If hu <> 25 Then
+                            ten1 = ten * 0.01
+                            ten1 = Int(ten1) + 1
+                            ten = ten1 * 100
+                        End If
+                    End If
+                End If
+                If ten >= 12000 Then
+                    ten = 12000
+                End If
+            End If
+            If han >= 6 Then
+                ' This gives 18000, 24000, 36000 or 48000.
+                ten = han * 3000
+            End If
+        End If
+        Return ten
+    End Function
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
 

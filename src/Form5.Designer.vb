@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Dialog1
+Partial Class Form5
     Inherits System.Windows.Forms.Form
 
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
@@ -98,6 +98,7 @@ Partial Class Dialog1
         Me.Label3.Size = New System.Drawing.Size(38, 12)
         Me.Label3.TabIndex = 17
         Me.Label3.Text = "Label3"
+        Me.Label3.Visible = False
         '
         'Label2
         '
@@ -140,7 +141,7 @@ Partial Class Dialog1
         Me.GroupBox2.Size = New System.Drawing.Size(126, 255)
         Me.GroupBox2.TabIndex = 13
         Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = "翻"
         '
         'RadioButton17
         '
@@ -256,7 +257,7 @@ Partial Class Dialog1
         Me.GroupBox1.Size = New System.Drawing.Size(100, 223)
         Me.GroupBox1.TabIndex = 12
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = "符"
         '
         'RadioButton8
         '
@@ -338,6 +339,7 @@ Partial Class Dialog1
         'RadioButton1
         '
         Me.RadioButton1.AutoSize = True
+        Me.RadioButton1.Checked = True
         Me.RadioButton1.Location = New System.Drawing.Point(25, 25)
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(47, 16)
@@ -346,7 +348,7 @@ Partial Class Dialog1
         Me.RadioButton1.Text = "30符"
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
-        'Dialog1
+        'Form5
         '
         Me.AcceptButton = Me.OK_Button
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
@@ -363,10 +365,10 @@ Partial Class Dialog1
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "Dialog1"
+        Me.Name = "Form5"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "Dialog1"
+        Me.Text = "ツモ"
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
