@@ -126,17 +126,16 @@ Public Class Form1
     ''' names copied into the grid headers. Later clicks ask before calling licet.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        RadioButton1.Checked = True
-
         DataGridView1.Columns(1).HeaderCell.Value = TextBox1.Text
         DataGridView1.Columns(2).HeaderCell.Value = TextBox6.Text
         DataGridView1.Columns(3).HeaderCell.Value = TextBox7.Text
         DataGridView1.Columns(4).HeaderCell.Value = TextBox8.Text
 
         k = k + 1
-        ky = 1
-        h = 0
         If k = 1 Then
+            RadioButton1.Checked = True
+            ky = 1
+            h = 0
             ka = "東"
 
             Label6.Text = ka & "場" & ky & "局" & h & "本場"
@@ -1300,6 +1299,7 @@ Public Class Form1
     ''' to 8 is shown as 1 to 4 of the south round.
     ''' </summary>
     Private Sub tenpai()
+        ren = 0
         Call ryukyoku()
         h = h + 1
         If ky <= 4 Then
@@ -1356,9 +1356,14 @@ Public Class Form1
     Private Sub renchan()
         mky = ky
         mh = h
+        ren = 0
 
         h = h + 1
-        Label6.Text = ka & "場" & ky & "局" & h & "本場"
+        If ky <= 4 Then
+            Label6.Text = ka & "場" & ky & "局" & h & "本場"
+        Else
+            Label6.Text = ka & "場" & ky - 4 & "局" & h & "本場"
+        End If
 
     End Sub
 
@@ -1407,8 +1412,8 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Full reset: every total back to dten, round back to 東場1局0本場, history cleared, player 1
-    ''' dealer. k is 1 so the next start click asks again.
+    ''' Full reset: every total back to dten, riichi pot emptied, round back to 東場1局0本場, history
+    ''' cleared, player 1 dealer. k is 1 so the next start click asks again.
     ''' </summary>
     Private Sub licet()
         T1 = dten
@@ -1424,6 +1429,11 @@ Public Class Form1
         k = 1
         ky = 1
         h = 0
+        R1 = 0
+        R21 = 0
+        R22 = 0
+        R23 = 0
+        R24 = 0
         TextBox2.Text = T1
         TextBox3.Text = T2
         TextBox4.Text = T3
@@ -1519,9 +1529,9 @@ Public Class Form1
             If c <> 1 Then
                 h = mh
                 ky = mky
-                ' ren is set by noten and brenchan and cleared only at the end of this handler.
-                ' While it is set, the dealer steps back one seat (4→3→2→1→4), the reverse of the
-                ' forward rotation.
+                ' ren is set by noten and brenchan, and cleared by renchan, tenpai and the end of
+                ' this handler. While it is set, the dealer steps back one seat (4→3→2→1→4), the
+                ' reverse of the forward rotation.
                 If ren = 1 Then
                     If RadioButton4.Checked = True Then
                         RadioButton3.Checked = True
