@@ -1561,11 +1561,15 @@ Public Class Form1
             ' mmt holds the totals from before the last recorded result, because each record
             ' shifts mt into mmt before storing the new totals. Str gives non-negative numbers a
             ' leading space, which Integer.TryParse in the TextChanged handlers accepts, so T1..T4
-            ' follow the boxes.
+            ' follow the boxes. mt takes the restored totals too, so the next record shifts those.
             TextBox2.Text = Str(mmt1)
             TextBox3.Text = Str(mmt2)
             TextBox4.Text = Str(mmt3)
             TextBox5.Text = Str(mmt4)
+            mt1 = mmt1
+            mt2 = mmt2
+            mt3 = mmt3
+            mt4 = mmt4
             Dim index As Integer = DataGridView1.RowCount - 1
             If index >= 0 Then
                 DataGridView1.Rows(index).Selected = True

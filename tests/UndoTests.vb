@@ -11,6 +11,11 @@ Public Class UndoTests
                  Click(main.直前の動作を戻すToolStripMenuItem, Message("それ以上は戻れません", DialogResult.OK))
                  Assert.Equal({25000, 25000, 25000, 25000}, Points(main))
                  Assert.Equal("東場1局0本場", main.Label6.Text)
+                 ' The next result and its undo start from the restored totals, not the undone ones.
+                 Click(main.Button6, Hand(1, 30, 20))
+                 Assert.Equal({24000, 26000, 25000, 25000}, Points(main))
+                 Click(main.Button12)
+                 Assert.Equal({25000, 25000, 25000, 25000}, Points(main))
              End Sub)
     End Sub
 
