@@ -347,6 +347,7 @@ Public Class Form1
         Form5 = New Form5(Me)
         Form5.StartPosition = FormStartPosition.CenterScreen
         Form5.ShowDialog()
+        Form5.Dispose()
 
         If Form5.DialogResult = DialogResult.OK Then
 
@@ -591,6 +592,7 @@ Public Class Form1
 
         Form2.StartPosition = FormStartPosition.CenterScreen
         Form2.ShowDialog()
+        Form2.Dispose()
 
         If Form2.DialogResult = DialogResult.OK Then
 
@@ -635,6 +637,7 @@ Public Class Form1
         Form2 = New Form2(Me)
         Form2.StartPosition = FormStartPosition.CenterScreen
         Form2.ShowDialog()
+        Form2.Dispose()
 
         If Form2.DialogResult = DialogResult.OK Then
 
@@ -736,6 +739,7 @@ Public Class Form1
         Form5 = New Form5(Me)
         Form5.StartPosition = FormStartPosition.CenterScreen
         Form5.ShowDialog()
+        Form5.Dispose()
 
         If Form5.DialogResult = DialogResult.OK Then
 
@@ -881,6 +885,7 @@ Public Class Form1
         Form5 = New Form5(Me)
         Form5.StartPosition = FormStartPosition.CenterScreen
         Form5.ShowDialog()
+        Form5.Dispose()
 
         If Form5.DialogResult = DialogResult.OK Then
 
@@ -1026,6 +1031,7 @@ Public Class Form1
         Form5 = New Form5(Me)
         Form5.StartPosition = FormStartPosition.CenterScreen
         Form5.ShowDialog()
+        Form5.Dispose()
 
         If Form5.DialogResult = DialogResult.OK Then
 
@@ -1171,6 +1177,7 @@ Public Class Form1
         Form2 = New Form2(Me)
         Form2.StartPosition = FormStartPosition.CenterScreen
         Form2.ShowDialog()
+        Form2.Dispose()
 
         If Form2.DialogResult = DialogResult.OK Then
 
@@ -1214,6 +1221,7 @@ Public Class Form1
         Form2 = New Form2(Me)
         Form2.StartPosition = FormStartPosition.CenterScreen
         Form2.ShowDialog()
+        Form2.Dispose()
 
         If Form2.DialogResult = DialogResult.OK Then
 
@@ -1413,7 +1421,8 @@ Public Class Form1
 
     ''' <summary>
     ''' Full reset: every total back to dten, riichi pot emptied, round back to 東場1局0本場, history
-    ''' cleared, player 1 dealer. k is 1 so the next start click asks again.
+    ''' cleared, player 1 dealer. k is 1 so the next start click asks again, and m is 1 so there is
+    ''' nothing to undo.
     ''' </summary>
     Private Sub licet()
         T1 = dten
@@ -1450,7 +1459,7 @@ Public Class Form1
         mt3 = dten
         mt4 = dten
 
-        m = 0
+        m = 1
         c = 0
         DataGridView1.Rows.Clear()
         If k = 1 Then
@@ -1505,6 +1514,7 @@ Public Class Form1
             mt3 = dten
             mt4 = dten
         End If
+        Form4.Dispose()
     End Sub
 
     Private Sub ContextMenuStrip1_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
@@ -1571,12 +1581,12 @@ Public Class Form1
             mt3 = mmt3
             mt4 = mmt4
             Dim index As Integer = DataGridView1.RowCount - 1
+            DataGridView1.ClearSelection()
             If index >= 0 Then
                 DataGridView1.Rows(index).Selected = True
             End If
-            ' Removal goes through SelectedRows, so every row the user has also selected is
-            ' removed too. The last row was selected above, so it is always among them when the
-            ' grid is not empty.
+            ' Removal goes through SelectedRows. The user's own selection was cleared above, so
+            ' the last row is the only one selected and the only one removed.
             For Each row As DataGridViewRow In DataGridView1.SelectedRows
                 '新しい行でない場合、
                 If Not row.IsNewRow Then

@@ -322,6 +322,7 @@ Public Class Form2
         Me.Form6 = New Form6(Me)
         Me.Form6.StartPosition = FormStartPosition.CenterScreen
         Me.Form6.ShowDialog()
+        Me.Form6.Dispose()
 
     End Sub
 

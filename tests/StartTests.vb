@@ -26,6 +26,9 @@ Public Class StartTests
                  Assert.Equal({25000, 25000, 25000, 25000}, Points(main))
                  Assert.Equal(0, main.DataGridView1.RowCount)
                  Assert.Equal("東場1局0本場", main.Label6.Text)
+                 ' A reset leaves nothing to undo.
+                 Click(main.Button12, Message("それ以上は戻れません", DialogResult.OK))
+                 Assert.Equal({25000, 25000, 25000, 25000}, Points(main))
              End Sub)
     End Sub
 
