@@ -210,7 +210,7 @@ Public Class Form2
         Me.Close()
     End Sub
 
-    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Label3.Text = Me.Form1.Label3.Text
         ' Integer.Parse throws unless Form1's Label3 holds an integer. Form1 must be set, since
         ' this reads it without a check.

@@ -19,7 +19,7 @@ Public Class Form5
         Me.Close()
     End Sub
 
-    Private Sub Dialog1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Copied once when the dialog loads, so later changes to the main window's label are not
         ' reflected here.
         Label3.Text = Form1.Label3.Text
