@@ -82,7 +82,7 @@ Public Class Form1
     ''' is 1000 exactly while player 1's deposit is down, which stops a second charge. Example: T1
     ''' 25000 becomes 24000 and R1 rises by 1000.
     ''' </summary>
-    Private Sub CheckBox1_Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.Click
+    Private Sub CheckBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.Click
         If CheckBox1.Checked = True Then
             If R21 <> 1000 Then
                 R21 = 1000
@@ -505,7 +505,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.Click
+    Private Sub CheckBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.Click
         If CheckBox2.Checked = True Then
             If R22 <> 1000 Then
                 R22 = 1000
@@ -523,7 +523,7 @@ Public Class Form1
         TextBox3.Text = T2
     End Sub
 
-    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.Click
+    Private Sub CheckBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.Click
         If CheckBox3.Checked = True Then
             If R23 <> 1000 Then
                 R23 = 1000
@@ -541,7 +541,7 @@ Public Class Form1
         TextBox4.Text = T3
     End Sub
 
-    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.Click
+    Private Sub CheckBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.Click
         If CheckBox4.Checked = True Then
             If R24 <> 1000 Then
                 R24 = 1000
